@@ -50,6 +50,7 @@ Partial Class Guida
         Me.TextBox_Guida.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox_Guida.Size = New System.Drawing.Size(593, 425)
         Me.TextBox_Guida.TabIndex = 1
+        Me.TextBox_Guida.TabStop = False
         Me.TextBox_Guida.Text = resources.GetString("TextBox_Guida.Text")
         '
         'Button3

@@ -101,7 +101,7 @@ Public Class Posta
 
         ' Only the first test file is checked here; later ones are opened one by one inside the
         ' loop.
-        If (System.IO.File.Exists("C:\TEST\Domande1.pdf")) Then
+        If (System.IO.File.Exists("C:\TEST\Compito1.pdf")) Then
 
             If (cont_Email <= Nr_Domande_Generate) Then
 
@@ -120,9 +120,9 @@ Public Class Posta
 
                         message.Body = TextBox_Messaggio.Text
 
-                        ' Recipient k always gets Domande{k}.pdf, which is why the number of
+                        ' Recipient k always gets Compito{k}.pdf, which is why the number of
                         ' generated tests must be at least cont_Email.
-                        Dim attachment = New Attachment("C:\TEST\Domande" & k & ".pdf")
+                        Dim attachment = New Attachment("C:\TEST\Compito" & k & ".pdf")
 
                         message.Attachments.Add(attachment)
 

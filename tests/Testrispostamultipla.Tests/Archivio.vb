@@ -35,4 +35,23 @@ Public Module Archivio
         CaricaArgomenti("argomenti.csv")
         CaricaDomande("domande.csv")
     End Sub
+
+    ''' <summary>
+    ''' Loads the archive into an empty C:\TEST, then from the desk sets 2 questions of Storia and
+    ''' 3 of Geografia per test, confirms and generates Quanti tests; Poi runs before it closes.
+    ''' </summary>
+    Public Sub Genera(ByVal Quanti As Integer, Optional ByVal Poi As Action(Of Elaborazione) = Nothing)
+        Cancella("C:\TEST")
+        CaricaArchivio()
+        Dim Elaborazione = Programma.Forms.Elaborazione
+        DallaScrivania(Function(Scrivania) Scrivania.Button_Elaborazione, Elaborazione, Sub()
+                                                                                           Elaborazione.NumericUpDown1.Value = 2
+                                                                                           Elaborazione.NumericUpDown2.Value = 3
+                                                                                           Elaborazione.NumericUpDown_Test_da_Generare.Value = Quanti
+                                                                                           Elaborazione.Button_Conferma.PerformClick()
+                                                                                           Elaborazione.Button_Genera.PerformClick()
+                                                                                           If Poi IsNot Nothing Then Poi(Elaborazione)
+                                                                                           Elaborazione.Button3.PerformClick()
+                                                                                       End Sub)
+    End Sub
 End Module

@@ -12,7 +12,7 @@ Imports Programma = Test_risposta_multipla.My.MyProject
 ''' </summary>
 Public Module Finestre
 
-    Public ReadOnly Cartella As String = AppDomain.CurrentDomain.BaseDirectory & "lavoro"
+    Public ReadOnly Cartella As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "lavoro")
     Public ReadOnly Messaggi As New List(Of String)
     Private ReadOnly Coda As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Avvio As New Lazy(Of Boolean)(AddressOf Avvia)
