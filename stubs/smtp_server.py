@@ -6,8 +6,7 @@ TLS, so the TLS context lowers OpenSSL's security level. Run it with Debian's py
 
     /usr/bin/python3 stubs/smtp_server.py PORTA PASSWORD MAILDIR
 
-The certificate is stubs/localhost.crt with its key stubs/localhost.key (made and trusted by
-stubs/certificato.sh). It prints "pronto" once it listens, and runs until it is stopped.
+The certificate and its key are the ones that stubs/certificato.sh makes and trusts. It prints "pronto" once it listens, and runs until it is stopped.
 """
 import os
 import signal
@@ -21,7 +20,7 @@ from aiosmtpd.smtp import AuthResult, LoginPassword
 
 def main():
     porta, password, maildir = int(sys.argv[1]), sys.argv[2].encode(), sys.argv[3]
-    cartella = os.path.dirname(os.path.abspath(__file__))
+    cartella = "/usr/local/share/test-risposta-multipla"
     contesto = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
     contesto.set_ciphers("DEFAULT:@SECLEVEL=0")
     contesto.minimum_version = ssl.TLSVersion.TLSv1
