@@ -6,7 +6,8 @@ TLS, so the TLS context lowers OpenSSL's security level. Run it with Debian's py
 
     /usr/bin/python3 stubs/smtp_server.py PORTA PASSWORD MAILDIR
 
-The certificate and its key are the ones that stubs/certificato.sh makes and trusts. It prints "pronto" once it listens, and runs until it is stopped.
+The certificate and its key are the ones that stubs/certificato.sh makes and trusts. It prints
+"pronto" once it listens, and runs until it is stopped.
 """
 import os
 import signal
