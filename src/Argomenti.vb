@@ -66,6 +66,7 @@ Public Class Argomenti
             Next
         Else
             MsgBox("ATTENZIONE ! Il file selezionato non è valido", MsgBoxStyle.Exclamation)
+            Exit Sub
         End If
 
         'abilita il pulsante nella mia scrivania

@@ -74,6 +74,7 @@ Public Class Domande
             Next
         Else
             MsgBox("ATTENZIONE ! Il file selezionato non è valido", MsgBoxStyle.Exclamation)
+            Exit Sub
         End If
 
         'abilita il pulsante nella mia scrivania

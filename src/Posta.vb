@@ -29,7 +29,7 @@ Public Class Posta
         lun = Len(ipath)
 
         ' The extension is the last three characters, and only "csv" or "CSV" is accepted.
-        If lun > 0 Then ext = ipatH.Substring(lun - 3) Else ext = ""
+        If lun >= 3 Then ext = ipatH.Substring(lun - 3) Else ext = ""
         'Se il file è CSV
         If lun > 0 And ext = "csv" Or ext = "CSV" Then
 
@@ -104,12 +104,13 @@ Public Class Posta
         If (System.IO.File.Exists("C:\TEST\Compito1.pdf")) Then
 
             If (cont_Email <= Nr_Domande_Generate) Then
+                Dim NonInviati As String = ""
 
                 For k = 1 To cont_Email
 
                     Dim message As New MailMessage()
 
-                    ' An error for one recipient moves on to the next one.
+                    ' An error for one recipient is noted and sending moves on to the next one.
                     Try
                         message.From = New MailAddress(TextBox_posta.Text)
                         message.To.Add(Email(k))
@@ -126,17 +127,25 @@ Public Class Posta
 
                         message.Attachments.Add(attachment)
 
-                        Dim smtp As New SmtpClient(TextBox_SMTP.Text)
-                        smtp.Port = VB.Int(TextBox_SMTP_Porta.Text)
+                        Using smtp As New SmtpClient(TextBox_SMTP.Text)
+                            smtp.Port = VB.Int(TextBox_SMTP_Porta.Text)
 
-                        smtp.EnableSsl = True
-                        smtp.Credentials = New System.Net.NetworkCredential(TextBox_posta.Text, TextBox_Password.Text)
-                        smtp.Send(message)
+                            smtp.EnableSsl = True
+                            smtp.Credentials = New System.Net.NetworkCredential(TextBox_posta.Text, TextBox_Password.Text)
+                            smtp.Send(message)
+                        End Using
 
                     Catch ex As Exception
+                        NonInviati = NonInviati & Environment.NewLine & Email(k) & ": " & ex.Message
                     End Try
+                    message.Dispose()
 
                 Next
+
+                If NonInviati <> "" Then
+                    MsgBox("ATTENZIONE ! Test non inviati a:" & NonInviati, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
             Else
                 MsgBox("ATTENZIONE ! Nr. Domande < Nr. Indirizzi E-mail", MsgBoxStyle.Exclamation)
                 Exit Sub

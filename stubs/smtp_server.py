@@ -28,7 +28,8 @@ def main():
     contesto.load_cert_chain(os.path.join(cartella, "localhost.crt"), os.path.join(cartella, "localhost.key"))
 
     def autentica(server, session, envelope, mechanism, auth_data):
-        return AuthResult(success=isinstance(auth_data, LoginPassword) and auth_data.password == password)
+        return AuthResult(success=isinstance(auth_data, LoginPassword) and auth_data.password == password,
+                          handled=False)
 
     server = Controller(Mailbox(maildir), hostname="127.0.0.1", port=porta, tls_context=contesto,
                         require_starttls=True, authenticator=autentica)

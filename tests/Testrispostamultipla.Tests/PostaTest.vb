@@ -85,23 +85,31 @@ Public Class PostaTest
     End Sub
 
     <Fact>
-    Public Sub Nulla_e_inviato_con_troppi_indirizzi_senza_compiti_o_con_un_file_non_csv()
+    Public Sub Nulla_e_inviato_con_troppi_indirizzi_senza_compiti_con_un_server_che_rifiuta_o_con_un_file_non_csv()
         Esegui(Sub()
                    NuoveFinestre()
                    Genera(1)
                    File.WriteAllText("indirizzi.csv", "Indirizzi" & vbCrLf & "uno@scuola.example" & vbCrLf & "due@scuola.example" & vbCrLf)
+                   File.WriteAllText("uno.csv", "Indirizzi" & vbCrLf & "uno@scuola.example" & vbCrLf)
                    File.WriteAllText("indirizzi.txt", "Indirizzi;tre@scuola.example" & vbCrLf)
                    Dim Prima = Server.Lettere().Count
                    Messaggi.Clear()
                    Posta("indirizzi.csv", Sub(Modulo)
+                                              Modulo.Button_InviaTest.PerformClick()
+                                              Modulo.TextBox1.Text = "uno.csv"
+                                              Modulo.Button2.PerformClick()
+                                              Modulo.TextBox_Password.Text = "sbagliata"
                                               Modulo.Button_InviaTest.PerformClick()
                                               Cancella("C:\TEST")
                                               Modulo.Button_InviaTest.PerformClick()
                                               Modulo.TextBox1.Text = "indirizzi.txt"
                                               Modulo.Button2.PerformClick()
                                           End Sub)
+                   Assert.Equal(4, Messaggi.Count)
+                   Assert.StartsWith("ATTENZIONE ! Test non inviati a:" & vbLf & "uno@scuola.example: ", Messaggi(1))
+                   Messaggi.RemoveAt(1)
                    Assert.Equal({"ATTENZIONE ! Nr. Domande < Nr. Indirizzi E-mail", "Nella cartella C:\TEST non esistono Domande", "ATTENZIONE ! Il file selezionato non è valido"}, Messaggi)
-                   Assert.Equal(2, cont_Email)
+                   Assert.Equal(1, cont_Email)
                    Assert.Equal(Prima, Server.Lettere().Count)
                End Sub)
     End Sub
