@@ -11,8 +11,7 @@ Public Class Elaborazione
 
     ''' <summary>
     ''' A single generator is shared by every draw. New Random instances created in quick succession
-    ''' on .NET Framework can get the same time-based seed and repeat the same sequence, so each
-    ''' rndN below is only another name for this instance.
+    ''' on .NET Framework can get the same time-based seed and repeat the same sequence.
     ''' </summary>
     Private Shared ReadOnly Generatore_Casuale As New Random()
 
@@ -321,8 +320,6 @@ Public Class Elaborazione
             Griglia_risposte.Add("Compito Nr." & q & "   ")
 
             Dim Giochiamo1 = New List(Of Integer)
-            ' Same instance as Generatore_Casuale, not a new generator.
-            Dim rnd1 = Generatore_Casuale
 
             ' Rejection sampling: draw, and keep the number only if it is new. When the count
             ' equals ContArg(1), the result is a random order of all of the topic's questions.
@@ -331,7 +328,7 @@ Public Class Elaborazione
 
                 ' The upper bound of Next is exclusive. Example: ContArg(1) = 5 gives Next(1, 6),
                 ' which returns 1..5, the same 1-based columns filled in Conferma.
-                Dim NumeroACaso1 = rnd1.Next(1, ContArg(1) + 1)
+                Dim NumeroACaso1 = Generatore_Casuale.Next(1, ContArg(1) + 1)
 
                 ' IndexOf = -1 means the number is not in the list yet. This keeps questions in
                 ' the same exam distinct.
@@ -407,13 +404,12 @@ Public Class Elaborazione
             ' Topics 2 to 20 repeat the topic 1 block with their own counter, ContArg and array
             ' row. Each block continues the numbering of the topic before it.
             Dim Giochiamo2 = New List(Of Integer)
-            Dim rnd2 = Generatore_Casuale
 
             ' For a hidden or zero counter the loop does not run, and the two loops after it add
             ' nothing.
             While Giochiamo2.Count <> NumericUpDown2.Value
 
-                Dim NumeroaCaso2 = rnd2.Next(1, ContArg(2) + 1)
+                Dim NumeroaCaso2 = Generatore_Casuale.Next(1, ContArg(2) + 1)
 
                 If Giochiamo2.IndexOf(NumeroaCaso2) = -1 Then
                     Giochiamo2.Add(NumeroaCaso2)
@@ -449,11 +445,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo3 = New List(Of Integer)
-            Dim rnd3 = Generatore_Casuale
 
             While Giochiamo3.Count <> NumericUpDown3.Value
 
-                Dim NumeroaCaso3 = rnd3.Next(1, ContArg(3) + 1)
+                Dim NumeroaCaso3 = Generatore_Casuale.Next(1, ContArg(3) + 1)
 
                 If Giochiamo3.IndexOf(NumeroaCaso3) = -1 Then
                     Giochiamo3.Add(NumeroaCaso3)
@@ -489,11 +484,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo4 = New List(Of Integer)
-            Dim rnd4 = Generatore_Casuale
 
             While Giochiamo4.Count <> NumericUpDown4.Value
 
-                Dim NumeroaCaso4 = rnd4.Next(1, ContArg(4) + 1)
+                Dim NumeroaCaso4 = Generatore_Casuale.Next(1, ContArg(4) + 1)
 
                 If Giochiamo4.IndexOf(NumeroaCaso4) = -1 Then
                     Giochiamo4.Add(NumeroaCaso4)
@@ -528,11 +522,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo5 = New List(Of Integer)
-            Dim rnd5 = Generatore_Casuale
 
             While Giochiamo5.Count <> NumericUpDown5.Value
 
-                Dim NumeroaCaso5 = rnd5.Next(1, ContArg(5) + 1)
+                Dim NumeroaCaso5 = Generatore_Casuale.Next(1, ContArg(5) + 1)
 
                 If Giochiamo5.IndexOf(NumeroaCaso5) = -1 Then
                     Giochiamo5.Add(NumeroaCaso5)
@@ -568,11 +561,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo6 = New List(Of Integer)
-            Dim rnd6 = Generatore_Casuale
 
             While Giochiamo6.Count <> NumericUpDown6.Value
 
-                Dim NumeroaCaso6 = rnd6.Next(1, ContArg(6) + 1)
+                Dim NumeroaCaso6 = Generatore_Casuale.Next(1, ContArg(6) + 1)
 
                 If Giochiamo6.IndexOf(NumeroaCaso6) = -1 Then
                     Giochiamo6.Add(NumeroaCaso6)
@@ -608,11 +600,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo7 = New List(Of Integer)
-            Dim rnd7 = Generatore_Casuale
 
             While Giochiamo7.Count <> NumericUpDown7.Value
 
-                Dim NumeroaCaso7 = rnd7.Next(1, ContArg(7) + 1)
+                Dim NumeroaCaso7 = Generatore_Casuale.Next(1, ContArg(7) + 1)
 
                 If Giochiamo7.IndexOf(NumeroaCaso7) = -1 Then
                     Giochiamo7.Add(NumeroaCaso7)
@@ -648,11 +639,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo8 = New List(Of Integer)
-            Dim rnd8 = Generatore_Casuale
 
             While Giochiamo8.Count <> NumericUpDown8.Value
 
-                Dim NumeroaCaso8 = rnd8.Next(1, ContArg(8) + 1)
+                Dim NumeroaCaso8 = Generatore_Casuale.Next(1, ContArg(8) + 1)
 
                 If Giochiamo8.IndexOf(NumeroaCaso8) = -1 Then
                     Giochiamo8.Add(NumeroaCaso8)
@@ -688,11 +678,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo9 = New List(Of Integer)
-            Dim rnd9 = Generatore_Casuale
 
             While Giochiamo9.Count <> NumericUpDown9.Value
 
-                Dim NumeroaCaso9 = rnd9.Next(1, ContArg(9) + 1)
+                Dim NumeroaCaso9 = Generatore_Casuale.Next(1, ContArg(9) + 1)
 
                 If Giochiamo9.IndexOf(NumeroaCaso9) = -1 Then
                     Giochiamo9.Add(NumeroaCaso9)
@@ -728,11 +717,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo10 = New List(Of Integer)
-            Dim rnd10 = Generatore_Casuale
 
             While Giochiamo10.Count <> NumericUpDown10.Value
 
-                Dim NumeroaCaso10 = rnd10.Next(1, ContArg(10) + 1)
+                Dim NumeroaCaso10 = Generatore_Casuale.Next(1, ContArg(10) + 1)
 
                 If Giochiamo10.IndexOf(NumeroaCaso10) = -1 Then
                     Giochiamo10.Add(NumeroaCaso10)
@@ -768,11 +756,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo11 = New List(Of Integer)
-            Dim rnd11 = Generatore_Casuale
 
             While Giochiamo11.Count <> NumericUpDown11.Value
 
-                Dim NumeroaCaso11 = rnd11.Next(1, ContArg(11) + 1)
+                Dim NumeroaCaso11 = Generatore_Casuale.Next(1, ContArg(11) + 1)
 
                 If Giochiamo11.IndexOf(NumeroaCaso11) = -1 Then
                     Giochiamo11.Add(NumeroaCaso11)
@@ -808,11 +795,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo12 = New List(Of Integer)
-            Dim rnd12 = Generatore_Casuale
 
             While Giochiamo12.Count <> NumericUpDown12.Value
 
-                Dim NumeroaCaso12 = rnd12.Next(1, ContArg(12) + 1)
+                Dim NumeroaCaso12 = Generatore_Casuale.Next(1, ContArg(12) + 1)
 
                 If Giochiamo12.IndexOf(NumeroaCaso12) = -1 Then
                     Giochiamo12.Add(NumeroaCaso12)
@@ -848,11 +834,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo13 = New List(Of Integer)
-            Dim rnd13 = Generatore_Casuale
 
             While Giochiamo13.Count <> NumericUpDown13.Value
 
-                Dim NumeroaCaso13 = rnd13.Next(1, ContArg(13) + 1)
+                Dim NumeroaCaso13 = Generatore_Casuale.Next(1, ContArg(13) + 1)
 
                 If Giochiamo13.IndexOf(NumeroaCaso13) = -1 Then
                     Giochiamo13.Add(NumeroaCaso13)
@@ -888,11 +873,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo14 = New List(Of Integer)
-            Dim rnd14 = Generatore_Casuale
 
             While Giochiamo14.Count <> NumericUpDown14.Value
 
-                Dim NumeroaCaso14 = rnd14.Next(1, ContArg(14) + 1)
+                Dim NumeroaCaso14 = Generatore_Casuale.Next(1, ContArg(14) + 1)
 
                 If Giochiamo14.IndexOf(NumeroaCaso14) = -1 Then
                     Giochiamo14.Add(NumeroaCaso14)
@@ -928,11 +912,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo15 = New List(Of Integer)
-            Dim rnd15 = Generatore_Casuale
 
             While Giochiamo15.Count <> NumericUpDown15.Value
 
-                Dim NumeroaCaso15 = rnd15.Next(1, ContArg(15) + 1)
+                Dim NumeroaCaso15 = Generatore_Casuale.Next(1, ContArg(15) + 1)
 
                 If Giochiamo15.IndexOf(NumeroaCaso15) = -1 Then
                     Giochiamo15.Add(NumeroaCaso15)
@@ -968,11 +951,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo16 = New List(Of Integer)
-            Dim rnd16 = Generatore_Casuale
 
             While Giochiamo16.Count <> NumericUpDown16.Value
 
-                Dim NumeroaCaso16 = rnd16.Next(1, ContArg(16) + 1)
+                Dim NumeroaCaso16 = Generatore_Casuale.Next(1, ContArg(16) + 1)
 
                 If Giochiamo16.IndexOf(NumeroaCaso16) = -1 Then
                     Giochiamo16.Add(NumeroaCaso16)
@@ -1008,11 +990,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo17 = New List(Of Integer)
-            Dim rnd17 = Generatore_Casuale
 
             While Giochiamo17.Count <> NumericUpDown17.Value
 
-                Dim NumeroaCaso17 = rnd17.Next(1, ContArg(17) + 1)
+                Dim NumeroaCaso17 = Generatore_Casuale.Next(1, ContArg(17) + 1)
 
                 If Giochiamo17.IndexOf(NumeroaCaso17) = -1 Then
                     Giochiamo17.Add(NumeroaCaso17)
@@ -1048,11 +1029,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo18 = New List(Of Integer)
-            Dim rnd18 = Generatore_Casuale
 
             While Giochiamo18.Count <> NumericUpDown18.Value
 
-                Dim NumeroaCaso18 = rnd18.Next(1, ContArg(18) + 1)
+                Dim NumeroaCaso18 = Generatore_Casuale.Next(1, ContArg(18) + 1)
 
                 If Giochiamo18.IndexOf(NumeroaCaso18) = -1 Then
                     Giochiamo18.Add(NumeroaCaso18)
@@ -1088,11 +1068,10 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo19 = New List(Of Integer)
-            Dim rnd19 = Generatore_Casuale
 
             While Giochiamo19.Count <> NumericUpDown19.Value
 
-                Dim NumeroaCaso19 = rnd19.Next(1, ContArg(19) + 1)
+                Dim NumeroaCaso19 = Generatore_Casuale.Next(1, ContArg(19) + 1)
 
                 If Giochiamo19.IndexOf(NumeroaCaso19) = -1 Then
                     Giochiamo19.Add(NumeroaCaso19)
@@ -1127,12 +1106,11 @@ Public Class Elaborazione
             Next
 
             Dim Giochiamo20 = New List(Of Integer)
-            Dim rnd20 = Generatore_Casuale
 
             ' Last topic block. Topics above 20 have no counter, so they are never drawn.
             While Giochiamo20.Count <> NumericUpDown20.Value
 
-                Dim NumeroaCaso20 = rnd20.Next(1, ContArg(20) + 1)
+                Dim NumeroaCaso20 = Generatore_Casuale.Next(1, ContArg(20) + 1)
 
                 If Giochiamo20.IndexOf(NumeroaCaso20) = -1 Then
                     Giochiamo20.Add(NumeroaCaso20)
