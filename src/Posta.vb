@@ -24,12 +24,12 @@ Public Class Posta
         Dim tmpL(200000)
 
 
-        ipatH = TextBox1.Text
+        ipath = TextBox1.Text
         count = 0
         lun = Len(ipath)
 
         ' The extension is the last three characters, and only "csv" or "CSV" is accepted.
-        If lun >= 3 Then ext = ipatH.Substring(lun - 3) Else ext = ""
+        If lun >= 3 Then ext = ipath.Substring(lun - 3) Else ext = ""
         'Se il file è CSV
         If lun > 0 And ext = "csv" Or ext = "CSV" Then
 
@@ -70,9 +70,8 @@ Public Class Posta
             Label_Info1.Visible = True
 
             ' The first field is treated as a header and skipped: a file with a header and 3
-            ' addresses gives count = 4, nr = 3 and fills Email(1) to Email(3).
-            Dim nr As Integer = count - 1
-            Label_Info1.Text = "Hai caricato " & nr & " Indirizzi E-mail: "
+            ' addresses gives count = 4, reports 3 and fills Email(1) to Email(3).
+            Label_Info1.Text = "Hai caricato " & (count - 1) & " Indirizzi E-mail: "
             ' The Email array is refilled from index 1, but the list text below is appended to, so
             ' loading again adds to what is shown.
             cont_Email = 0
