@@ -279,9 +279,8 @@ Public Class Elaborazione
     Private Sub Button_Genera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Genera.Click
 
 
-        ' Holds the number of exams requested (1 to 500 in the designer), not a number of
-        ' questions.
-        Nr_Domande_Generate = NumericUpDown_Test_da_Generare.Value
+        ' The number of exams requested, 1 to 500 in the designer.
+        Nr_Test_Generati = NumericUpDown_Test_da_Generare.Value
 
 
         'Controllo se nella cartella esistono file precedenti

@@ -102,7 +102,7 @@ Public Class Posta
         ' loop.
         If (System.IO.File.Exists("C:\TEST\Compito1.pdf")) Then
 
-            If (cont_Email <= Nr_Domande_Generate) Then
+            If (cont_Email <= Nr_Test_Generati) Then
                 Dim NonInviati As String = ""
 
                 For k = 1 To cont_Email

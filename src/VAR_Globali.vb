@@ -8,7 +8,7 @@ Module VAR_Globali
     Public ContTotalDomande As Integer      'conta il totale delle domande inserite in archivio
 
 
-    Public Nr_Domande_Generate As Integer  'registra l'effettivo numero delle domande generate
+    Public Nr_Test_Generati As Integer  'registra l'effettivo numero dei test generati
     ''' <summary>
     ''' DOM, RISP_A, RISP_B, RISP_C, RISP_Esatta and ARG share index i for one question, its three
     ''' options, right answer and topic.
